@@ -78,12 +78,10 @@ namespace EWayBillPortal
         private static string Post(NameValueCollection form)
         {
             string token = form["token"] ?? "", text;
-            if (!Captchas.TryGetValue(token, out text) || !string.Equals(text, form["Captcha"], StringComparison.OrdinalIgnoreCase))
-            {
-                Captchas.Remove(token);
-                return PrintForm("Invalid captcha");
-            }
+            bool known = Captchas.TryGetValue(token, out text);
             Captchas.Remove(token);
+            if (!known || !string.Equals(text, form["Captcha"], StringComparison.OrdinalIgnoreCase))
+                return PrintForm("Invalid captcha");
             string[] keys = { form["EwbNo"], form["GenBy"], form["EwbDate"], form["DocNo"] };
             foreach (string line in File.ReadAllLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "bills.csv")))
             {
