@@ -1,27 +1,16 @@
 Public Class PrintEWayBillTests
 
-    ' The program hands its four arguments to PrintBill, whose access-key check ends it with code 0.
-    ' A WebEway that can't be loaded or a PrintBill that throws leaves it open or failing.
+    ' Load and Print hand the labels to PrintBill, whose access-key check refuses the program's placeholder key
+    ' and returns to the form, so only Quit closes it. A PrintBill that ends the process ends this test run.
     <Fact>
-    Public Sub StartEndsAtTheAccessKeyCheck()
-        Dim v_Exe As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PrintEWayBillDN.exe")
-        Dim v_Args As String = "321000000001 29AAACR5055K1Z5 15-12-2026 INV-101"
-        Dim v_Start As ProcessStartInfo
+    Public Sub PrintReturnsToTheFormUntilQuit()
+        Using v_frmPrintEWayBill As New frmPrintEWayBill
+            v_frmPrintEWayBill.Show()
+            v_frmPrintEWayBill.Button1.PerformClick()
+            Assert.True(v_frmPrintEWayBill.Visible)
 
-        If Environment.OSVersion.Platform = PlatformID.Unix Then
-            v_Start = New ProcessStartInfo("mono", """" & v_Exe & """ " & v_Args)
-        Else
-            v_Start = New ProcessStartInfo(v_Exe, v_Args)
-        End If
-        v_Start.UseShellExecute = False
-
-        Using v_Process As Process = Process.Start(v_Start)
-            Dim v_Ended As Boolean = v_Process.WaitForExit(60000)
-            If Not v_Ended Then
-                v_Process.Kill()
-            End If
-            Assert.True(v_Ended, "PrintEWayBillDN did not end within a minute")
-            Assert.Equal(0, v_Process.ExitCode)
+            v_frmPrintEWayBill.Button2.PerformClick()
+            Assert.False(v_frmPrintEWayBill.Visible)
         End Using
     End Sub
 End Class

@@ -24,9 +24,6 @@ namespace WebEway
                     frmbrowser.ShowDialog();
                 }
             }
-            // This ends the whole process with code 0 on every path, including a key mismatch or a
-            // cancelled captcha, so callers never regain control.
-            Environment.Exit(0);
         }
 
         private void CopyFiles()
