@@ -1,7 +1,7 @@
 Imports Microsoft.VisualBasic
 Public Class frmPrintEWayBill
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPrintEWayBill_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim cmm_args() As String
         Dim v_ErrMsg As String
         cmm_args = Environment.GetCommandLineArgs
