@@ -4,7 +4,6 @@ Public Class frmPrintEWayBill
     Private Sub frmPrintEWayBill_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim cmm_args() As String
         Dim v_ErrMsg As String
-        cmm_args = Environment.GetCommandLineArgs
         v_ErrMsg = ""
         ' The designer starts the form with a wait cursor, so reset it here.
         Me.Cursor = System.Windows.Forms.Cursors.Arrow
